@@ -27,11 +27,15 @@ Public Class CRCalendarTests
     End Get
   End Property
 
-  Private Function DayCell(ByVal day As Integer) As Label
+  Private Function DayIndex(ByVal day As Integer) As Short
     For index As Short = 0 To 37
-      If mCal.Label8(index).Caption = CStr(day) Then Return mCal.Label8(index)
+      If mCal.Label8(index).Caption = CStr(day) Then Return index
     Next
-    Return Nothing
+    Return -1
+  End Function
+
+  Private Function DayCell(ByVal day As Integer) As Label
+    Return mCal.Label8(DayIndex(day))
   End Function
 
   ' As a mouse click on the cell raises it.
@@ -49,10 +53,7 @@ Public Class CRCalendarTests
   Public Sub J1_ShowsTodaysMonth()
     Dim today As Date = Date.Today
     Assert.Equal(CultureInfo.CurrentCulture.TextInfo.ToTitleCase(today.ToString("MMMM yyyy")), MesAno)
-    Dim index As Short
-    For index = 0 To 37
-      If mCal.Label8(index).Caption = CStr(today.Day) Then Exit For
-    Next
+    Dim index As Short = DayIndex(today.Day)
     Assert.Equal((CInt(today.DayOfWeek) + 6) Mod 7, index Mod 7)
     Assert.Equal(Color.White.ToArgb(), mCal.Label8(index).BackColor.ToArgb())
     Assert.Equal(VBLibrary.VB6BorderStyleConstants.FixedSingle, mCal.Label8(index).BorderStyle)

@@ -126,9 +126,10 @@ Public Class VB6ControlArray(Of T As Control)
   End Property
 
   Private Sub Element_Click(ByVal sender As Object, ByVal e As EventArgs)
-    Dim name As String = DirectCast(sender, Control).Name
+    Dim element As Control = DirectCast(sender, Control)
+    Dim name As String = element.Name
     Dim args() As Object = {IndexOf(name)}
-    Dim holder As Control = DirectCast(sender, Control).Parent
+    Dim holder As Control = element.Parent
     Do While holder IsNot Nothing
       Dim handler As MethodInfo = holder.GetType().GetMethod(name.Substring(0, name.LastIndexOf("_"c)) & "_Click", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
       If handler IsNot Nothing Then
