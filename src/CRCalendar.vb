@@ -266,7 +266,7 @@ Imports VBLibrary.Events
 
     '--fevereiro em ano bissexto
     mMeses(2).DiasMes = 28
-    If vMes = 2 And vAno Mod 4 = 0 Then
+    If vMes = 2 And DateTime.IsLeapYear(vAno) Then
       mMeses(2).DiasMes = 29
     End If
 

@@ -133,6 +133,9 @@ Public Class CRCalendarTests
     ShowDate("10/02/2025")
     Assert.Equal(28, mCal.DiasNoMes)
     Assert.Equal("", mCal.Label8(33).Caption)
+    ShowDate("10/02/2100")
+    Assert.Equal(28, mCal.DiasNoMes)
+    Assert.Equal("28", mCal.Label8(27).Caption)
   End Sub
 
   <Fact>
