@@ -322,9 +322,9 @@ Imports VBLibrary.Events
     Next
 
     mvarDiasMes = mMeses(mvarMes).DiasMes
-    ' Reset so the next click restores the cleared background instead of a colour from the
-    ' previous month.
-    mvarCorAnt = 12632256
+    ' Keep the stored day's background (green on a Sunday) so the next click restores it instead
+    ' of a colour from the previous month.
+    mvarCorAnt = VB6Support.ToOleColor6(Label8(mvarIndDia).BackColor)
 
 AjustaCalendario_Exit:
     Exit Sub

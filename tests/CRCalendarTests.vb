@@ -111,6 +111,9 @@ Public Class CRCalendarTests
     Assert.Equal(20, mCal.Dia)
     Assert.Equal("20/03/2025", mCal.Data)
     Assert.Equal(2, mChanges)
+    ShowDate("16/03/2025")
+    ClickDay(20)
+    Assert.Equal(Color.Lime.ToArgb(), DayCell(16).BackColor.ToArgb())
   End Sub
 
   <Fact>
