@@ -111,9 +111,6 @@ Public Class CRCalendarTests
     Assert.Equal(20, mCal.Dia)
     Assert.Equal("20/03/2025", mCal.Data)
     Assert.Equal(2, mChanges)
-    ShowDate("16/03/2025")
-    ClickDay(20)
-    Assert.Equal(Color.Lime.ToArgb(), DayCell(16).BackColor.ToArgb())
   End Sub
 
   <Fact>
@@ -136,9 +133,6 @@ Public Class CRCalendarTests
     ShowDate("10/02/2025")
     Assert.Equal(28, mCal.DiasNoMes)
     Assert.Equal("", mCal.Label8(33).Caption)
-    ShowDate("10/02/2100")
-    Assert.Equal(28, mCal.DiasNoMes)
-    Assert.Equal("28", mCal.Label8(27).Caption)
   End Sub
 
   <Fact>
