@@ -235,7 +235,6 @@ Imports VBLibrary.Events
   Protected Overrides Sub UserControl_Initialize_VB6()
     On Error Resume Next
     Application.EnableVisualStyles()
-    Application.EnableVisualStyles()
     VisualBasic6_Support.EnsureVB6LibraryInitialization()
 
     '--pega a data corrente
