@@ -279,11 +279,11 @@ Imports VBLibrary.Events
 
     '--dia da semana do primeiro dia do mes
     vData = VB6Methods.Format6(vPrimeiroDia & "/" & vMes & "/" & vAno, "dd/mm/yyyy")
-    vDiaSemana = VB6Support.Weekday6(CDate(vData), 1)
-    If vDiaSemana = 1 Then
+    vDiaSemana = VB6Support.Weekday6(CDate(vData), vbSunday)
+    If vDiaSemana = vbSunday Then
       vIndice = 6
     Else
-      ' Weekday6 with first day 1 counts Sunday as 1, so Monday to Saturday land in columns 0 to 5
+      ' Weekday6 from vbSunday counts Sunday as 1, so Monday to Saturday land in columns 0 to 5
       ' and Sunday in column 6, matching the header S T Q Q S S D. A month starting on a Wednesday
       ' gives 4 - 2 = 2.
       vIndice = vDiaSemana - 2
@@ -308,7 +308,7 @@ Imports VBLibrary.Events
       Label8(vI).Caption = CStr(vDiaMes)
       Label8(vI).Enabled = True
       vData = VB6Methods.Format6(vDiaMes & "/" & vMes & "/" & vAno, "dd/mm/yyyy")
-      If VB6Support.Weekday6(CDate(vData), 1) = 1 Then
+      If VB6Support.Weekday6(CDate(vData), vbSunday) = vbSunday Then
         Label8(vI).BackColor = VB6Support.FromOleColor6(QBColor(10))
       End If
       vIndice = vIndice + 1

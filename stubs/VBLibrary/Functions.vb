@@ -28,9 +28,9 @@ Public NotInheritable Class VB6Support
     Return ColorTranslator.ToOle(color)
   End Function
 
-  ''' <summary>VB6's Weekday: with firstDayOfWeek 1, Sunday is 1 and Saturday 7.</summary>
-  Public Shared Function Weekday6(ByVal day As Date, ByVal firstDayOfWeek As Integer) As Integer
-    Return DateAndTime.Weekday(day, CType(firstDayOfWeek, FirstDayOfWeek))
+  ''' <summary>VB6's Weekday: with firstDayOfWeek vbSunday, Sunday is 1 and Saturday 7.</summary>
+  Public Shared Function Weekday6(ByVal day As Date, ByVal firstDayOfWeek As FirstDayOfWeek) As Integer
+    Return DateAndTime.Weekday(day, firstDayOfWeek)
   End Function
 End Class
 
