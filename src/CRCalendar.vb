@@ -399,13 +399,11 @@ AjustaCalendario_Err:
     End Sub
 
     Public Sub EventHandler(ByVal CodErro As Integer, ByVal Descricao As String)
-      Dim args_() As Object = New Object() {CodErro, Descricao}
-      MyBase.Interceptor.DispatchEvent(args_)
+      MyBase.Interceptor.DispatchEvent(New Object() {CodErro, Descricao})
     End Sub
 
     Public Shared Sub Raise(ByVal sender As IVB6Component, ByVal eventName As String, ByVal CodErro As Integer, ByVal Descricao As String)
-      Dim args_() As Object = New Object() {CodErro, Descricao}
-      VB6Utils.DispatchEvent(sender, eventName, args_)
+      VB6Utils.DispatchEvent(sender, eventName, New Object() {CodErro, Descricao})
     End Sub
 
     Public Delegate Sub ArrayEventHandler(ByRef index_ As Short, ByVal CodErro As Integer, ByVal Descricao As String)
