@@ -1,5 +1,5 @@
-' Each job of the calendar (J1 to J6) through a real CRCalendar on a shown form, under pt-BR, then
-' the rules and error paths they rest on.
+' Each job of the calendar through a real CRCalendar on a shown form, under pt-BR, then the rules
+' and error paths they rest on.
 Public Class CRCalendarTests
   Implements IDisposable
 
@@ -50,7 +50,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J1_ShowsTodaysMonth()
+  Public Sub ShowsTodaysMonth()
     Dim today As Date = Date.Today
     Assert.Equal(CultureInfo.CurrentCulture.TextInfo.ToTitleCase(today.ToString("MMMM yyyy")), MesAno)
     Dim index As Short = DayIndex(today.Day)
@@ -66,7 +66,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J2_ShowsADate()
+  Public Sub ShowsADate()
     mChanges = 0
     mCal.Data = "15/03/2025"
     mCal.Refresh()
@@ -79,7 +79,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J3_ShowsADateByParts()
+  Public Sub ShowsADateByParts()
     mChanges = 0
     mCal.Mes = 3
     mCal.Dia = 15
@@ -92,7 +92,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J4_MarksADay()
+  Public Sub MarksADay()
     ShowDate("15/03/2025")
     mCal(10) = RGB(255, 0, 0)
     Assert.Equal(Color.Red.ToArgb(), DayCell(10).BackColor.ToArgb())
@@ -100,7 +100,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J5_PicksADayAndGivesThePickedBeforeItsColourBack()
+  Public Sub PicksADayAndGivesThePickedBeforeItsColourBack()
     ShowDate("15/03/2025")
     ClickDay(16)
     Assert.Equal(Color.White.ToArgb(), DayCell(16).BackColor.ToArgb())
@@ -114,7 +114,7 @@ Public Class CRCalendarTests
   End Sub
 
   <Fact>
-  Public Sub J6_DisablesAndEnablesTheDayGrid()
+  Public Sub DisablesAndEnablesTheDayGrid()
     mCal.Habilitado = False
     Assert.False(DayCell(1).Enabled)
     mCal.Habilitado = True
